@@ -1,0 +1,31 @@
+Option Explicit On
+Option Strict On
+Imports System.Runtime.InteropServices
+''' <summary>
+''' Changing this Guid, a DispId or member order breaks existing COM clients.
+''' </summary>
+<Guid("A3D43E54-824D-4538-A28A-B5385B0F51CF")>
+Public Interface cDCoAS_3600_09
+
+'''<summary>
+'''The functions in this class define the <see cref="cDCoAS_3600_09"/> properties.
+'''</summary>   
+
+
+    <DispId(1)>
+    Function GetOverwrite(ByVal Name As String, ByVal Item As Integer, ByRef Value As Double, ByRef ProgDet As Boolean) As Integer
+
+    <DispId(2)>
+    Function GetPreference(ByVal Item As Integer, ByRef Value As Double) As Integer
+
+    ''' <summary>
+    ''' Callers that omit ItemType get eItemType.Objects; GetOverwrite takes no ItemType.
+    ''' </summary>
+    <DispId(3)>
+    Function SetOverwrite(ByVal Name As String, ByVal Item As Integer, ByVal Value As Double,
+        Optional ByVal ItemType As eItemType = eItemType.Objects) As Integer
+
+    <DispId(4)>
+    Function SetPreference(ByVal Item As Integer, ByVal Value As Double) As Integer
+
+End Interface

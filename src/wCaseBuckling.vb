@@ -1,0 +1,13 @@
+''' <summary>
+''' Adds no members of its own; only the two base constructors are exposed.
+''' </summary>
+Friend Class wCaseBuckling
+Inherits cWrapper(Of cCaseBuckling)
+Implements cCaseBuckling
+Public Sub New(ByVal objInner As Object)
+MyBase.New(objInner)
+End Sub
+Public Sub New(ByVal channelName As String)
+MyBase.New(channelName)
+End Sub
+End Class

@@ -1,0 +1,32 @@
+''' <summary>
+''' Concrete design code wrapper. Every call forwards to the inner object and returns its status
+''' unchanged. The Private members are reachable only through cDCoEurocode_2_2023.
+''' </summary>
+Friend Class wDCoEurocode_2_2023
+    Inherits cWrapper(Of ETABSv1.cDCoEurocode_2_2023)
+    Implements ETABSv1.cDCoEurocode_2_2023
+
+    Private Function GetOverwrite(Name As String, Item As Integer, ByRef Value As Double, ByRef ProgDet As Boolean) As Integer Implements ETABSv1.cDCoEurocode_2_2023.GetOverwrite
+        Return ObjInner.GetOverwrite(Name, Item, Value, ProgDet)
+    End Function
+
+    Private Function GetPreference(Item As Integer, ByRef Value As Double) As Integer Implements ETABSv1.cDCoEurocode_2_2023.GetPreference
+        Return ObjInner.GetPreference(Item, Value)
+    End Function
+
+    ''' <summary>
+    ''' ItemType defaults to Objects. No ProgDet is taken, unlike GetOverwrite.
+    ''' </summary>
+    Private Function SetOverwrite(Name As String, Item As Integer, Value As Double, Optional ItemType As eItemType = eItemType.Objects) As Integer Implements ETABSv1.cDCoEurocode_2_2023.SetOverwrite
+        Return ObjInner.SetOverwrite(Name, Item, Value, ItemType)
+    End Function
+
+    Private Function SetPreference(Item As Integer, Value As Double) As Integer Implements ETABSv1.cDCoEurocode_2_2023.SetPreference
+        Return ObjInner.SetPreference(Item, Value)
+    End Function
+
+    Public Sub New(objInner As Object, version As Double)
+        MyBase.New(objInner, version)
+    End Sub
+
+End Class
