@@ -7,7 +7,7 @@ Imports System.Runtime.InteropServices
 <Guid("C2D90F38-1CEB-433C-95BD-641442E78A98")>
 Public Enum eFramePropType As Integer
     ''' <summary>
-    ''' Values run from 1 to 46 and each matches its DispId. Callers store these integers, so a new
+    ''' Values run from 1 to 47 and each matches its DispId. Callers store these integers, so a new
     ''' shape goes at the end with the next number. No member is 0, so a variable that is never set
     ''' holds no named shape.
     ''' </summary>
@@ -57,4 +57,5 @@ Public Enum eFramePropType As Integer
     <DispId(44)> Cold_Pipe = 44
     <DispId(45)> Cold_T = 45
     <DispId(46)> Trapezoidal = 46
+    <DispId(47)> Generic = 47
 End Enum
