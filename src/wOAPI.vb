@@ -45,13 +45,15 @@ Friend Class wOAPI
         ' Registered before the model wrapper is created, in both constructors.
         modOAPI.AddResolveEventHandler()
         ' Wraps the inner object's SapModel, read through SafeProp rather than by a direct
-        ' property call.
-        m_SapModel = New wSapModel(CObj(Me.SafeProp(Of cSapModel)(Function(t) t.SapModel)))
+        ' property call, with the host program's API version for the gated members below it.
+        OAPIVersionNumberGUI = GetOAPIVersionNumber()
+        m_SapModel = New wSapModel(CObj(Me.SafeProp(Of cSapModel)(Function(t) t.SapModel)), OAPIVersionNumberGUI)
     End Sub
     Public Sub New(ByVal channelName As String)
         MyBase.New(channelName)
         modOAPI.AddResolveEventHandler()
         ' The model wrapper uses the same channel name as this object.
-        m_SapModel = New wSapModel(channelName)
+        OAPIVersionNumberGUI = GetOAPIVersionNumber()
+        m_SapModel = New wSapModel(channelName, OAPIVersionNumberGUI)
     End Sub
 End Class
