@@ -30,36 +30,64 @@ Public Class Helper
         Return OAPIVersion
     End Function
 
+    ''' <summary>
+    ''' Reaches the host program that registered itself with cOAPI.SetAsActiveObject on this
+    ''' machine, by its type name.
+    ''' </summary>
     Public Function GetObject(typeName As String) As cOAPI Implements cHelper.GetObject
-        Throw New NotImplementedException()
+        Return New wOAPI("ipc://" & typeName)
     End Function
 
+    ''' <summary>
+    ''' The same for the host program of one process, which also registered under its process id.
+    ''' </summary>
     Public Function GetObjectProcess(typeName As String, pid As Integer) As cOAPI Implements cHelper.GetObjectProcess
-        Throw New NotImplementedException()
+        Return New wOAPI("ipc://" & typeName & "_" & pid)
     End Function
 
     Public Function CreateObjectHost(hostName As String, fullPath As String) As cOAPI Implements cHelper.CreateObjectHost
-        Throw New NotImplementedException()
+        Return CreateObjectHostPort(hostName, ServicePort, fullPath)
     End Function
 
     Public Function CreateObjectHostPort(hostName As String, portNumber As Integer, fullPath As String) As cOAPI Implements cHelper.CreateObjectHostPort
-        Throw New NotImplementedException()
+        Return AskService(hostName, portNumber, NameOf(CreateObject), fullPath)
     End Function
 
     Public Function CreateObjectProgIDHost(hostName As String, progID As String) As cOAPI Implements cHelper.CreateObjectProgIDHost
-        Throw New NotImplementedException()
+        Return CreateObjectProgIDHostPort(hostName, ServicePort, progID)
     End Function
 
     Public Function CreateObjectProgIDHostPort(hostName As String, portNumber As Integer, progID As String) As cOAPI Implements cHelper.CreateObjectProgIDHostPort
-        Throw New NotImplementedException()
+        Return AskService(hostName, portNumber, NameOf(CreateObjectProgID), progID)
     End Function
 
     Public Function GetObjectHost(hostName As String, progID As String) As cOAPI Implements cHelper.GetObjectHost
-        Throw New NotImplementedException()
+        Return GetObjectHostPort(hostName, ServicePort, progID)
     End Function
 
     Public Function GetObjectHostPort(hostName As String, portNumber As Integer, progID As String) As cOAPI Implements cHelper.GetObjectHostPort
-        Throw New NotImplementedException()
+        Return AskService(hostName, portNumber, NameOf(GetObject), progID)
+    End Function
+
+    ''' <summary>
+    ''' The port the API service listens on where the caller gives none.
+    ''' </summary>
+    Private Const ServicePort As Integer = 11650
+
+    ''' <summary>
+    ''' Asks the API service on hostName to make the local call named there, with its argument, on
+    ''' one line: "CALL&lt;tab&gt;ARGUMENT". The service answers "OK PORT/PATH", the channel at which
+    ''' it publishes that host program's objects, or "ERROR MESSAGE".
+    ''' </summary>
+    Private Shared Function AskService(hostName As String, portNumber As Integer, callName As String, argument As String) As cOAPI
+        Dim answer As String
+        Using client As New Net.Sockets.TcpClient(hostName, portNumber), stream = client.GetStream()
+            Dim writer As New IO.StreamWriter(stream) With {.AutoFlush = True}
+            writer.WriteLine(callName & vbTab & argument)
+            answer = New IO.StreamReader(stream).ReadLine()
+        End Using
+        If answer Is Nothing OrElse Not answer.StartsWith("OK ") Then Throw New InvalidOperationException("The API service on " & hostName & " refused " & callName & ": " & answer)
+        Return New wOAPI("tcp://" & hostName & ":" & answer.Substring(3))
     End Function
 
 End Class
