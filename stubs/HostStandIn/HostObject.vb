@@ -8,7 +8,7 @@ Imports ETABSv1
 
 ''' <summary>
 ''' The host program's cOAPI. Its API version is the setting HOST_STANDIN_OAPI_VERSION, by default
-''' the library's own. Started as a program, it registers itself as the active object and waits.
+''' the library's own. Started as a program, it registers itself as the active object and waits until ApplicationExit.
 ''' </summary>
 <ProgId("HostStandIn.HostObject")>
 Public Class HostObject
@@ -20,6 +20,7 @@ Public Class HostObject
     Private m_Visible As Boolean
     Private m_Channels As New List(Of IChannel)
     Private m_Published As New List(Of MarshalByRefObject)
+    Private ReadOnly m_Exited As New Threading.ManualResetEvent(False)
 
     Public Sub New()
         Dim setting As String = Environment.GetEnvironmentVariable("HOST_STANDIN_OAPI_VERSION")
@@ -31,7 +32,10 @@ Public Class HostObject
         host.ApplicationStart()
         If host.SetAsActiveObject() <> 0 Then Environment.Exit(1)
         Console.WriteLine("ready " & Process.GetCurrentProcess().Id)
-        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+        host.m_Exited.WaitOne()
+        ' Lets the answer to ApplicationExit reach its caller before the process ends.
+        Threading.Thread.Sleep(500)
+        host.UnsetAsActiveObject()
     End Sub
 
     Public Overrides Function InitializeLifetimeService() As Object
@@ -52,7 +56,7 @@ Public Class HostObject
     Public Function ApplicationExit(FileSave As Boolean) As Integer Implements cOAPI.ApplicationExit
         If FileSave AndAlso m_Model.FileCall("Save", {""}) <> 0 Then Return 1
         m_Visible = False
-        UnsetAsActiveObject()
+        m_Exited.Set()
         Return 0
     End Function
 
