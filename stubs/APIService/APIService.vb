@@ -58,7 +58,6 @@ Module APIService
     ''' Publishes the cOAPI and every API object under it, each under its interface's name.
     ''' </summary>
     Private Function Publish(oapi As cOAPI) As Integer
-        oapi.GetOAPIVersionNumber()
         Dim targets As New Dictionary(Of Type, Object)
         Collect(oapi, GetType(cOAPI), targets)
         m_Connections += 1

@@ -123,14 +123,14 @@ Friend Class Model
                 HandBack(ps, args, 0, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase) From {{"MyName", names.ToArray()}})
             Case method.Name = "Delete"
                 If Not names.Remove(key) Then Return 1
-                For Each recordKey In m_Store.Records.Keys.Where(Function(k) k.StartsWith(iface & "|") AndAlso k.EndsWith("|" & key)).ToList()
+                For Each recordKey In RecordKeys(iface, key)
                     m_Store.Records.Remove(recordKey)
                 Next
             Case method.Name = "ChangeName"
                 Dim index As Integer = names.IndexOf(key)
                 If index < 0 OrElse names.Contains(CStr(args(1))) Then Return 1
                 names(index) = CStr(args(1))
-                For Each recordKey In m_Store.Records.Keys.Where(Function(k) k.StartsWith(iface & "|") AndAlso k.EndsWith("|" & key)).ToList()
+                For Each recordKey In RecordKeys(iface, key)
                     m_Store.Records(recordKey.Substring(0, recordKey.Length - key.Length) & CStr(args(1))) = m_Store.Records(recordKey)
                     m_Store.Records.Remove(recordKey)
                 Next
@@ -165,6 +165,11 @@ Friend Class Model
                 HandBack(ps, args, If(keyed, 1, 0), found)
         End Select
         Return 0
+    End Function
+
+    ''' <summary>The keys of every record of that name in that interface's store.</summary>
+    Private Function RecordKeys(iface As String, key As String) As List(Of String)
+        Return m_Store.Records.Keys.Where(Function(k) k.StartsWith(iface & "|") AndAlso k.EndsWith("|" & key)).ToList()
     End Function
 
     Private Shared Function Arguments(ps As ParameterInfo(), args As Object()) As Dictionary(Of String, Object)
