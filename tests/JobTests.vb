@@ -87,6 +87,10 @@ Public Class JobTests
         Assert.Equal("1", name)
         Assert.Equal(0, model.PointObj.GetCoordCartesian(name, x, y, z))
         Assert.Equal({1.0, 2.0, 3.0}, {x, y, z})
+        Dim corner As String = ""
+        Assert.Equal(0, model.PointObj.AddCartesian(0.0, 4.0, 0.0, corner, "CORNER"))
+        Assert.Equal(0, model.PointObj.GetCoordCartesian("CORNER", x, y, z))
+        Assert.Equal({"CORNER", "0", "4", "0"}, {corner, CStr(x), CStr(y), CStr(z)})
         Assert.Equal(0, model.PointObj.SetRestraint(name, {True, True, True, False, False, False}))
         Assert.Equal(0, model.PointObj.GetRestraint(name, restraint))
         Assert.Equal({True, True, True, False, False, False}, restraint)

@@ -11,6 +11,10 @@ Public Class RemoteTests
 
     Private ReadOnly m_Processes As New List(Of Process)
 
+    ''' <summary>The API service in its own output folder, where the README starts it.</summary>
+    Private Shared ReadOnly ServicePath As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory,
+        "..", "..", "..", "..", "stubs", "APIService", "bin", New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).Parent.Name, "net48", "APIService.exe"))
+
     ''' <summary>Starts one of the stand-ins and waits until it says it is ready.</summary>
     Private Function Start(program As String, Optional arguments As String = "") As Process
         Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, program)
@@ -64,14 +68,14 @@ Public Class RemoteTests
     <Fact>
     Public Sub CreateObjectHostPortStartsAHostProgramThroughTheService()
         Dim port As Integer = FreePort()
-        Start("APIService.exe", port.ToString())
+        Start(ServicePath, port.ToString())
         AssertReachesTheModel(New Helper().CreateObjectHostPort("localhost", port, JobTests.HostPath))
     End Sub
 
     <Fact>
     Public Sub CreateObjectProgIDHostPortStartsAHostProgramThroughTheService()
         Dim port As Integer = FreePort()
-        Start("APIService.exe", port.ToString())
+        Start(ServicePath, port.ToString())
         AssertReachesTheModel(New Helper().CreateObjectProgIDHostPort("localhost", port, "HostStandIn.HostObject"))
     End Sub
 
@@ -79,7 +83,7 @@ Public Class RemoteTests
     Public Sub GetObjectHostPortFindsARunningHostProgramThroughTheService()
         Dim port As Integer = FreePort()
         Start("HostStandIn.exe")
-        Start("APIService.exe", port.ToString())
+        Start(ServicePath, port.ToString())
         AssertReachesTheModel(New Helper().GetObjectHostPort("localhost", port, "HostStandIn.HostObject"))
     End Sub
 

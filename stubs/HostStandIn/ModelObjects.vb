@@ -138,6 +138,8 @@ Friend Class Model
                 Dim nameIndex As Integer = Array.FindIndex(ps, Function(p) p.Name = "Name")
                 If nameIndex < 0 Then nameIndex = Array.FindIndex(ps, Function(p) p.ParameterType Is GetType(String))
                 If nameIndex < 0 Then Return 0
+                Dim userIndex As Integer = Array.FindIndex(ps, Function(p) p.Name = "UserName")
+                If userIndex >= 0 AndAlso Not String.IsNullOrEmpty(CStr(args(userIndex))) Then args(nameIndex) = args(userIndex)
                 If String.IsNullOrEmpty(CStr(args(nameIndex))) AndAlso ps(nameIndex).ParameterType.IsByRef Then
                     Dim number As Integer = names.Count + 1
                     While names.Contains(CStr(number))
