@@ -7,8 +7,7 @@ Imports System.Runtime.InteropServices
 <Guid("95EF4882-9C10-4DD5-86D4-863B8917F841")>
 Public Enum eBridgeResponseDesignRating As Integer
     ''' <summary>
-    ''' Up to S11_Longitudinal_Beam_Bot_Left, each value is its DispId minus one, so DispId 1 is 0
-    ''' and DispId 30 is 29.
+    ''' Each value is its DispId minus one, so DispId 1 is 0 and DispId 30 is 29.
     ''' </summary>
     <DispId(1)> S11_Longitudinal_Top_Left = 0
     <DispId(2)> S11_Longitudinal_Top_Center = 1
@@ -44,11 +43,11 @@ Public Enum eBridgeResponseDesignRating As Integer
     <DispId(28)> S11_Longitudinal_Slab_Bot_Right = 27
     <DispId(29)> S11_Longitudinal_Slab_Bot_Envelope = 28
     <DispId(30)> S11_Longitudinal_Beam_Bot_Left = 29
-    <DispId(31)> S11_Longitudinal_Beam_Bot_Center = 39
+    <DispId(31)> S11_Longitudinal_Beam_Bot_Center = 30
     <DispId(32)> S11_Longitudinal_Beam_Bot_Right = 31
     <DispId(33)> S11_Longitudinal_Beam_Bot_Envelope = 32
     ''' <summary>
-    ''' From here to the end, each value is again its DispId minus one: DispId 34 is 33 and DispId
+    ''' From here to the end, each value is still its DispId minus one: DispId 34 is 33 and DispId
     ''' 94 is 93.
     ''' </summary>
     <DispId(34)> Design_Shear_Demand_Concrete_Shear_Capacity_Ratio = 33
