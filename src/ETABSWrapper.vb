@@ -1,5 +1,3 @@
-Imports System.Runtime.CompilerServices
-
 ''' <summary>
 ''' Adapter for cEditFrame. Every member is Private, so it is reachable only through the
 ''' cEditFrame interface. Each member passes its arguments to ObjInner and returns the inner
