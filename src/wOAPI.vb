@@ -47,7 +47,7 @@ Friend Class wOAPI
         ' Wraps the inner object's SapModel, read through SafeProp rather than by a direct
         ' property call, with the host program's API version for the gated members below it.
         OAPIVersionNumberGUI = GetOAPIVersionNumber()
-        m_SapModel = New wSapModel(CObj(Me.SafeProp(Of cSapModel)(Function(t) t.SapModel)), OAPIVersionNumberGUI)
+        m_SapModel = New wSapModel(Me.SafeProp(Of cSapModel)(Function(t) t.SapModel), OAPIVersionNumberGUI)
     End Sub
     Public Sub New(ByVal channelName As String)
         MyBase.New(channelName)
