@@ -159,7 +159,7 @@ Friend Class wCaseStaticNonlinearStaged
         Return ObjInner.SetTargetForceParameters(Name, TolConvF, MaxIter, AccelFact, NoStop)
     End Function
 
-#Region "Contructors"
+#Region "Constructors"
     ''' <summary>
     ''' Wraps an in-process object; every call above goes straight to it.
     ''' </summary>
@@ -310,7 +310,7 @@ Friend Class wLoadCases
         Return ObjInner.GetTypeOAPI(Name, CaseType, SubType)
     End Function
 
-#Region "Contructors"
+#Region "Constructors"
     Sub New(objInner As Object)
         MyBase.New(objInner)
         ' These lines must follow MyBase.New, which VB requires as the first statement, so the

@@ -15,7 +15,7 @@ Friend Class wAutoSeismic
         Return ObjInner.SetIBC2006(Name, DirFlag, Eccen, PeriodFlag, CtType, UserT, UserZ, TopZ, BottomZ, R, Omega, Cd, I, IBC2006Option, Latitude, Longitude, ZipCode, Ss, S1, Tl, SiteClass, Fa, Fv)
     End Function
 
-#Region "Contructors"
+#Region "Constructors"
     Sub New(objInner As Object)
         MyBase.New(objInner)
     End Sub
@@ -32,7 +32,7 @@ Friend Class wAutoWind
     Inherits ETABSv1.cWrapper(Of ETABSv1.cAutoWind)
     Implements ETABSv1.cAutoWind
 
-#Region "Contructors"
+#Region "Constructors"
     Sub New(objInner As Object)
         MyBase.New(objInner)
     End Sub
@@ -46,7 +46,7 @@ Friend Class wAutoWindBridge
     Inherits ETABSv1.cWrapper(Of ETABSv1.cAutoWindBridge)
     Implements ETABSv1.cAutoWindBridge
 
-#Region "Contructors"
+#Region "Constructors"
     Sub New(objInner As Object)
         MyBase.New(objInner)
     End Sub
@@ -125,7 +125,7 @@ Friend Class wLoadPatterns
         Return ObjInner.SetSelfWTMultiplier(Name, SelfWTMultiplier)
     End Function
 
-#Region "Contructors"
+#Region "Constructors"
     Sub New(objInner As Object)
         MyBase.New(objInner)
         ' Runs after MyBase.New so the base part exists before Me.SafeProp is used. Each child
